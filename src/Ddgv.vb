@@ -74,6 +74,17 @@ Module Ddgv
             Forminit = False
         End With
     End Sub
+    ''' <summary>Leaves the DTMF code grid with rows 1 to 15 and empty codes.</summary>
+    Public Sub DTMFDGV_Clear()
+        With AFDTMF
+            .DGV.Rows.Clear()
+            .DGV.Rows.Add(15)
+            For I As Integer = 0 To 14
+                .DGV.Item(0, I).Value = I + 1
+                .DGV.Item(1, I).Value = ""
+            Next I
+        End With
+    End Sub
     Public Function CHname(ByVal Z As Integer) As String
         Dim Y2 As String = ""
         Try

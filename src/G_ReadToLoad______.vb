@@ -529,6 +529,7 @@ continueNext:
                 .ComboBox13.SelectedIndex = 1
                 .TextBox3.Text = "400 - 519.99750"
             End If
+            A_dim.Aband = WD(10, CHPA)
 
             TEMP1 = WD(15, CHPA) '  POWER
             ' Bit 7 of byte 15 gives index 0 or 1.
@@ -616,6 +617,7 @@ continueNext:
                 .ComboBox40.SelectedIndex = 1
                 .TextBox4.Text = "400 - 519.99750"
             End If
+            A_dim.Bband = WD(10, CHPA)
 
             TEMP1 = WD(15, CHPA) '  POWER
             TEMP2 = (TEMP1 And 128) \ 128
