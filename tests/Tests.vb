@@ -109,13 +109,13 @@ Module Tests
     Sub ReadToLoadRules()
         Bytes(5, 0, &HFF, &HFF, &HFF, &HFF, &H0, &H20, &H65, &H14)
         Bytes(6, 0, &H0, &H0, &H0, &H30, &HFF, &HFF, &HFF, &HFF)
-        Bytes(7, 0, &H0, &H50, &H62, &H14, &H0, &H0, &H0, &H0)
+        Bytes(7, 0, &H0, &H50, &H62, &H14, &HFF, &HFF, &HFF, &HFF)
         Bytes(177, 0, 1, 2, 10, 3)
         ReadToLoad()
         With AFCH.DGV
             Check(.Item(2, 5).Value = "" AndAlso WDCheckFF(5, 0, 15), "an &HFF channel is not empty")
             Check(.Item(1, 6).Value = "" AndAlso CDbl(.Item(2, 6).Value) = 300, "out of band: " & CStr(.Item(1, 6).Value))
-            Check(CDbl(.Item(3, 7).Value) = 146.25 AndAlso RDtoFreq(7, 7, 4) = "14625000", "TX 0 does not take RX")
+            Check(CDbl(.Item(3, 7).Value) = 146.25 AndAlso RDtoFreq(7, 7, 4) = "14625000", "an &HFF TX does not take RX")
         End With
         Check(AFDTMF.DGV.Item(1, 1).Value = "12", "DTMF code: " & AFDTMF.DGV.Item(1, 1).Value)
     End Sub
