@@ -5,9 +5,8 @@ Module Ddgv
             Forminit = True
             Dim DGVR As Integer = .DGV.Rows.Count
 
-            ' Rows are only added to an empty grid, so the loop below needs 0 or at least 128
-            ' existing rows.
-            If DGVR = 0 Then .DGV.Rows.Add(128)
+            ' Rows are added up to 128, so the loop below finds 128 rows.
+            If DGVR < 128 Then .DGV.Rows.Add(128 - DGVR)
             For I As Integer = 0 To 127
 
                 CHac(I) = 0

@@ -249,7 +249,7 @@ continueNext:
                 .PTTONSend.Checked = True
             End If
             .TextBoxID.Text = tt
-            If (WD(15, 203) And 0) <> 0 Then
+            If (WD(15, 203) And 2) <> 0 Then
                 .PTToffSend.Checked = False
             Else
                 .PTToffSend.Checked = True
@@ -668,7 +668,7 @@ continueNext:
                 Dim bb2 = CInt(StrSQL) \ 5
                 .ComboBox33.SelectedIndex = bb2
             Catch ex As Exception
-                For i = 0 To 6
+                For i = 0 To 5
                     WD(i, CHPA) = 0
                 Next
                 .ComboBox33.SelectedIndex = 0

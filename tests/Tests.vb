@@ -73,7 +73,7 @@ Module Tests
         Bytes(256, 0, Asc("H"), Asc("O"), Asc("M"), Asc("E"))
         ' Channel 1: UHF 446.00625 RX, 441.00625 TX, encode D754I, narrow, high power.
         Bytes(1, 0, &H25, &H6, &H60, &H44, &H25, &H6, &H10, &H44, 0, 0, &HD1, 0, 0, 0, 0, 0)
-        Bytes(203, 10, 1, 2, 3, 4, 5, 1)
+        Bytes(203, 10, 1, 2, 3, 4, 5, 3)
         Bytes(204, 2, 1)
         Bytes(176, 0, 1, 2, 3, &HFF)
         Bytes(226, 0, 5)
@@ -96,7 +96,7 @@ Module Tests
             Check(CStr(Cell) = Expect(i), "channel " & i \ 13 & " column " & 1 + i Mod 13 & ": " & CStr(Cell))
         Next
         With AFDTMF
-            Check(.TextBoxID.Text = "12345" AndAlso .PTTONSend.Checked AndAlso .ComboBox1.Text = "100", "DTMF settings")
+            Check(.TextBoxID.Text = "12345" AndAlso .PTTONSend.Checked AndAlso Not .PTToffSend.Checked AndAlso .ComboBox1.Text = "100", "DTMF settings")
             Check(.DGV.RowCount = 15 AndAlso .DGV.Item(1, 0).Value = "123", "DTMF codes")
         End With
         With AFoptional
@@ -126,7 +126,8 @@ Module Tests
         Ddgv.DGV_Clear(True, 20)
         Check(AFCH.DGV.RowCount = 20, "rows: " & AFCH.DGV.RowCount)
         Check(WDCheckFF(3, 0, 15) AndAlso WDCheckFF(259, 0, 5), "channel 3 is not &HFF")
-        Ddgv.DGV_Clear(True, 128)
+        Ddgv.DGV_Clear(True)
+        Check(AFCH.DGV.RowCount = 128, "rows after DGV_Clear(True): " & AFCH.DGV.RowCount)
     End Sub
 
     Sub OptionalShowsImage()
@@ -172,6 +173,13 @@ Module Tests
             .TextBox2.Text = "450"
             Raise(.TextBox2, "OnLeave", EventArgs.Empty)
             Check(ABFREQ(240) = "450.00000", "VFO A UHF: " & ABFREQ(240))
+            ' Choosing an offset keeps each VFO's band and tones.
+            .ComboBox40.SelectedIndex = 0
+            .ComboBox15.SelectedIndex = 1
+            .ComboBox38.SelectedIndex = 1
+            .ComboBox20.SelectedIndex = 3
+            .ComboBox33.SelectedIndex = 3
+            Check(WD(10, 241) = 1 AndAlso WD(10, 243) = 0 AndAlso CTCSStoSS(6, 241) = "67.0" AndAlso CTCSStoSS(6, 243) = "67.0", "offset: bands " & WD(10, 241) & " " & WD(10, 243))
         End With
     End Sub
 
