@@ -44,7 +44,6 @@ Module G_ReadToLoad更新介面控件
     Public Sub ReadToLoad()
         Dim Rfeq As String
 
-        Dim SQL As String
         Dim fg As String
         Dim TEMP1 As Byte
         Dim TEMP2 As Byte
@@ -65,7 +64,6 @@ Module G_ReadToLoad更新介面控件
                         DGVclearline(z)
                     Else
                         Rfeq = RDtoFreq(CH, 3, 0)
-                        SQL = 1
 
                         .DGV.Rows(z).Cells(0).Style.BackColor = AFCH_ChannelNo_backcolor
                         Try
@@ -83,9 +81,6 @@ Module G_ReadToLoad更新介面控件
                             GoTo continueNext
                         End If
                         Runcode = FreqRangeCheck(RR, tran_power)
-                        If Runcode = False Then
-
-                        End If
                         ' FreqRangeCheck's tran_power is used as an index into Column1. A value of
                         ' -1 leaves column 1 blank.
                         If tran_power = -1 Then
@@ -232,7 +227,6 @@ continueNext:
 
         '------------------DTMF
 
-        Dim chc As Integer
         With AFDTMF
             '   WITHFORMinit
             Forminit = True
@@ -248,7 +242,6 @@ continueNext:
             Else
                 .PTTONSend.Checked = True
             End If
-            .TextBoxID.Text = tt
             If (WD(15, 203) And 2) <> 0 Then
                 .PTToffSend.Checked = False
             Else
@@ -277,7 +270,6 @@ continueNext:
             '   WITHFORMinit
             Forminit = True
             Call DTMFDGV_Clear()
-            chc = .DGV.Rows.Count
             Forminit = True
             Try
                 ' Fifteen codes come from rows 176..190, bytes 0..4 each, so each code has at most
@@ -290,7 +282,7 @@ continueNext:
             Catch ex As Exception
 
             End Try
-            Dim vv = .BNDefault.Focus()
+            .BNDefault.Focus()
             Forminit = False
         End With
 
