@@ -12,21 +12,21 @@ Module G_ReadToLoad更新介面控件
                 .DGV.Rows(Z).Cells(0).Style.BackColor = AFCH_ChannelNo_backcolor
                 ' Column 2 stays editable so a frequency can still be typed into an empty row. The
                 ' other cleared columns become read-only.
-                For kp9 = 1 To .DGV.Columns.Count - 1
-                    .DGV.Item(kp9, Z).Value = ""
-                    If kp9 = 2 Then
+                For Col = 1 To .DGV.Columns.Count - 1
+                    .DGV.Item(Col, Z).Value = ""
+                    If Col = 2 Then
                         Continue For
                     Else
-                        .DGV.Item(kp9, Z).ReadOnly = True
+                        .DGV.Item(Col, Z).ReadOnly = True
                     End If
                 Next
-                For kp1k = 0 To &HF
-                    WD(kp1k, Z) = &HFF
+                For P = 0 To &HF
+                    WD(P, Z) = &HFF
                 Next
-                For kp1k = 0 To 5
+                For P = 0 To 5
                     ' A channel's second record sits 256 rows further on, so channel 5 uses row
                     ' 261, bytes 0..5. CHname uses the same offset.
-                    WD(kp1k, Z + &H100) = &HFF
+                    WD(P, Z + &H100) = &HFF
                 Next
                 Forminit = False
             End With
@@ -44,7 +44,7 @@ Module G_ReadToLoad更新介面控件
     Public Sub ReadToLoad()
         Dim Rfeq As String
 
-        Dim fg As String
+        Dim Tfeq As String
         Dim TEMP1 As Byte
         Dim TEMP2 As Byte
         Dim tt As String
@@ -53,7 +53,7 @@ Module G_ReadToLoad更新介面控件
                 '    WITHFORMinit
                 Forminit = True
                 Dim RD8栏位顺序 = 13
-                Dim tran_power As Integer
+                Dim Band As Integer
                 Dim RR As Double
                 ' Exactly 128 channels are read, so the grid must have at least 128 rows.
                 For i = 0 To 127
@@ -80,13 +80,13 @@ Module G_ReadToLoad更新介面控件
                             Call DGVclearline(z)
                             GoTo continueNext
                         End If
-                        Runcode = FreqRangeCheck(RR, tran_power)
-                        ' FreqRangeCheck's tran_power is used as an index into Column1. A value of
+                        Runcode = FreqRangeCheck(RR, Band)
+                        ' FreqRangeCheck's Band is used as an index into Column1. A value of
                         ' -1 leaves column 1 blank.
-                        If tran_power = -1 Then
+                        If Band = -1 Then
                             .DGV.Item(1, z).Value = ""
                         Else
-                            .DGV.Item(1, z).Value = .Column1.Items(tran_power)
+                            .DGV.Item(1, z).Value = .Column1.Items(Band)
                         End If
                         ' Columns 2..13 are unlocked, and column 1 keeps its current ReadOnly
                         ' state.
@@ -101,33 +101,33 @@ Module G_ReadToLoad更新介面控件
                         CHac(z) = &H1
                         ' The transmit frequency comes from bytes 4..7, just as the receive
                         ' frequency comes from bytes 0..3.
-                        fg = RDtoFreq(CH, 7, 4)
+                        Tfeq = RDtoFreq(CH, 7, 4)
                         ' An all-FF or all-zero transmit frequency means "same as receive". Column
                         ' 3 copies column 2, WD bytes 0..3 are copied into 4..7 so the image
                         ' matches the grid, and the range check is skipped.
-                        If fg <> "FFFFFFFF" AndAlso fg <> "00000000" AndAlso fg <> "FFFFFF" AndAlso fg <> "000000" Then
+                        If Tfeq <> "FFFFFFFF" AndAlso Tfeq <> "00000000" AndAlso Tfeq <> "FFFFFF" AndAlso Tfeq <> "000000" Then
 
                         Else
                             .DGV.Item(3, z).Value = .DGV.Item(2, z).Value
                             For j = 0 To 3
                                 WD(j + 4, z) = WD(j, z)
                             Next
-                            GoTo 1003
+                            GoTo TxFreqDone
                         End If
                         Try
-                            RR = CDbl(fg) / CHdotN
+                            RR = CDbl(Tfeq) / CHdotN
                         Catch ex As Exception
                             RR = 0
                         End Try
 
                         ' An out-of-range transmit frequency is also shown as the receive
                         ' frequency, but here WD bytes 4..7 are left as stored.
-                        If FreqRangeCheck(RR, tran_power) = False Then
+                        If FreqRangeCheck(RR, Band) = False Then
                             .DGV.Item(3, z).Value = .DGV.Item(2, z).Value
                         Else
                             .DGV.Item(3, z).Value = RR
                         End If
-1003:
+TxFreqDone:
                         If .DGV.Item(2, z).Value = Nothing Then Continue For
                         Try
                             Forminit = True
@@ -577,9 +577,9 @@ continueNext:
                 ' 0,1,2,5,0 gives "01250", which is 1250 \ 5 = index 250. A byte above 9 adds more
                 ' than one digit. If the text fails to parse or the index is out of range, bytes
                 ' 0..5 are zeroed and index 0 is shown.
-                Dim StrSQL = WD(1, CHPA) & WD(2, CHPA) & WD(3, CHPA) & WD(4, CHPA) & WD(5, CHPA)
-                Dim bb2 = CInt(StrSQL) \ 5
-                .ComboBox20.SelectedIndex = bb2
+                Dim OffsetDigits = WD(1, CHPA) & WD(2, CHPA) & WD(3, CHPA) & WD(4, CHPA) & WD(5, CHPA)
+                Dim OffsetIndex = CInt(OffsetDigits) \ 5
+                .ComboBox20.SelectedIndex = OffsetIndex
             Catch ex As Exception
                 For i = 0 To 5
                     WD(i, CHPA) = 0
@@ -656,9 +656,9 @@ continueNext:
                 .ComboBox34.SelectedIndex = 0
             End Try
             Try
-                Dim StrSQL = WD(1, CHPA) & WD(2, CHPA) & WD(3, CHPA) & WD(4, CHPA) & WD(5, CHPA)
-                Dim bb2 = CInt(StrSQL) \ 5
-                .ComboBox33.SelectedIndex = bb2
+                Dim OffsetDigits = WD(1, CHPA) & WD(2, CHPA) & WD(3, CHPA) & WD(4, CHPA) & WD(5, CHPA)
+                Dim OffsetIndex = CInt(OffsetDigits) \ 5
+                .ComboBox33.SelectedIndex = OffsetIndex
             Catch ex As Exception
                 For i = 0 To 5
                     WD(i, CHPA) = 0
