@@ -25,12 +25,12 @@ Module Ddgv
             'EOF
             For I As Integer = 0 To 127
                 For j As Integer = 0 To 15
-                    F_OpenFile.WD(j, I) = &HFFS
+                    F_OpenFile.WD(j, I) = &HFF
                 Next j
                 For j As Integer = 0 To 5
                     ' Name buffers sit at index 256 plus the channel, which is the Z that CHname
                     ' expects.
-                    F_OpenFile.WD(j, 256 + I) = &HFFS
+                    F_OpenFile.WD(j, 256 + I) = &HFF
                 Next j
             Next I
 
@@ -63,10 +63,10 @@ Module Ddgv
             'EOF
             For I As Integer = 0 To 127
                 For j As Integer = 0 To 15
-                    F_OpenFile.WD(j, I) = &HFFS
+                    F_OpenFile.WD(j, I) = &HFF
                 Next j
                 For j As Integer = 0 To 5
-                    F_OpenFile.WD(j, 256 + I) = &HFFS
+                    F_OpenFile.WD(j, 256 + I) = &HFF
                 Next j
             Next I
 
@@ -85,23 +85,23 @@ Module Ddgv
         End With
     End Sub
     Public Function CHname(ByVal Z As Integer) As String
-        Dim Y2 As String = ""
+        Dim S As String = ""
         Try
 
             For i As Integer = 0 To CHnameLen - 1
                 Dim w As Byte
                 w = F_OpenFile.WD(i, Z)
                 ' 0xFF ends the name, and the loop stops after CHnameLen bytes anyway.
-                If w = &HFFS Then Exit For
-                Y2 &= Chr(w)
+                If w = &HFF Then Exit For
+                S &= Chr(w)
             Next
-            CHacN(Z - 256) = Y2.Length
+            CHacN(Z - 256) = S.Length
         Catch
             ' Any failure, such as Z outside the buffer, records the length as 0.
             CHacN(Z - 256) = 0
         End Try
 
-        Return Y2
+        Return S
     End Function
 
 End Module
