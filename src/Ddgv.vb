@@ -27,7 +27,7 @@ Module Ddgv
                 For j As Integer = 0 To 15
                     F_OpenFile.WD(j, I) = &HFF
                 Next j
-                For j As Integer = 0 To 5
+                For j As Integer = 0 To CHnameLen - 1
                     ' Name buffers sit at index 256 plus the channel, which is the Z that CHname
                     ' expects.
                     F_OpenFile.WD(j, 256 + I) = &HFF
@@ -65,7 +65,7 @@ Module Ddgv
                 For j As Integer = 0 To 15
                     F_OpenFile.WD(j, I) = &HFF
                 Next j
-                For j As Integer = 0 To 5
+                For j As Integer = 0 To CHnameLen - 1
                     F_OpenFile.WD(j, 256 + I) = &HFF
                 Next j
             Next I

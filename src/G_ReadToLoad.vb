@@ -23,7 +23,7 @@ Module G_ReadToLoad更新介面控件
                 For P = 0 To &HF
                     WD(P, Z) = &HFF
                 Next
-                For P = 0 To 5
+                For P = 0 To CHnameLen - 1
                     ' A channel's second record sits 256 rows further on, so channel 5 uses row
                     ' 261, bytes 0..5. CHname uses the same offset.
                     WD(P, Z + &H100) = &HFF
